@@ -21,8 +21,8 @@ Overloads Property RenderMode() As VSToolStripRenderMode
             Return CType(MyBase.RenderMode, VSToolStripRenderMode)
         End Get
         Set(ByVal Value As VSToolStripRenderMode)
-            ' Assigning a renderer turns the base mode to Custom, so after VSStyle the getter
-            ' reads Custom, not VSStyle.
+            ' Assigning a renderer turns the base mode to Custom, which is 0 as VSStyle is, so
+            ' after VSStyle the getter reads VSStyle.
             If Value = VSToolStripRenderMode.VSStyle Then
                 Me.Renderer = New ToolStripProfessionalRenderer(New TanColorTable())
             Else

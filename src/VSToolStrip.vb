@@ -17,7 +17,7 @@ Public Class VSToolStrip
         Me.Renderer = New ToolStripProfessionalRenderer(New TanColorTable())
     End Sub
     ''' <summary>
-    ''' After VSStyle this reads back Custom, because a set renderer switches the base mode.
+    ''' After VSStyle this reads back VSStyle: a set renderer switches the base mode to Custom, also 0.
     ''' </summary>
     <Category("Appearance"), _
     Description("Die auf das Steuerelement angewendeten Zugriffsstile.")> _
